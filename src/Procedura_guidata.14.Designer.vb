@@ -1,0 +1,61 @@
+Partial Class Procedura_guidata
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabPage6 As DratefenTabPage
+    Friend WithEvents Label125 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents btnTestCfg As System.Windows.Forms.Button
+    Friend WithEvents btnModCfg As System.Windows.Forms.Button
+    Friend WithEvents btnNuovaCfg As System.Windows.Forms.Button
+    Friend WithEvents TabPage5 As DratefenTabPage
+    Friend WithEvents pBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents Btn_InviaCfg As System.Windows.Forms.Button
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents ButtonTornaMenuCfg As System.Windows.Forms.Button
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents btnSaveCfgFile As System.Windows.Forms.Button
+    Friend WithEvents TabPage4 As DratefenTabPage
+    Friend WithEvents Label154 As System.Windows.Forms.Label
+    Friend WithEvents DratefenGroupBox8 As DratefenGroupBox
+    Friend WithEvents ComboBoxAbilitaNUMOUT5 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label155 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxAbilitaNUMOUT4 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label188 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxAbilitaNUMOUT3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label190 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxAbilitaNUMOUT2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label191 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNUMOUT5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNUMOUT4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNUMOUT3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNUMOUT2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNUMOUT1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents TabPage3 As DratefenTabPage
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents DratefenGroupBox7 As DratefenGroupBox
+    Friend WithEvents ComboBoxAbilitaNUMIN5 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label167 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxAbilitaNUMIN4 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label164 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxAbilitaNUMIN3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label165 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxAbilitaNUMIN2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label163 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNUMIN5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label152 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNUMIN4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label153 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxNUMIN3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label137 As System.Windows.Forms.Label
+
+End Class
