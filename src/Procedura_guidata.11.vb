@@ -13,12 +13,12 @@ Partial Public Class Procedura_guidata
     ''' Slot j stands for phone-book position j + 1. The clear loops write slots 0 to 249, so this
     ''' array and simNumeri need at least 250 elements.
     ''' </summary>
-    Private emptySimNoIndex() As Integer   'Vettore che contiene 1 dove la sim e' memorizzata, 0 dove non e' occupata (per riempire indice)
+    Private emptySimNoIndex(249) As Integer   'Vettore che contiene 1 dove la sim e' memorizzata, 0 dove non e' occupata (per riempire indice)
     ''' <summary>
     ''' Kept in step with emptySimNoIndex: the text at j is shown only while emptySimNoIndex(j) is
     ''' 1.
     ''' </summary>
-    Private simNumeri() As String
+    Private simNumeri(249) As String
 
 #Region "Rubrica"
 
@@ -535,11 +535,11 @@ Partial Public Class Procedura_guidata
         AlarmIN4()
     End Sub
 
-    Private Sub CheckBoxInviaSMSVrete_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBoxInviaSMSVrete_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxInviaSMSVrete.CheckedChanged
         AlarmVrete()
     End Sub
 
-    Private Sub CheckBoxEsegueAzioneVRete_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBoxEsegueAzioneVRete_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxEsegueAzioneVRete.CheckedChanged
         AlarmVrete()
     End Sub
 
@@ -785,8 +785,8 @@ Partial Public Class Procedura_guidata
 
     'creazione lettura comando veloce
 
-    Private comandiVelociId As Dictionary(Of Integer, Integer)
-    Private statoInternazionali As Dictionary(Of Integer, String)
+    Private comandiVelociId As New Dictionary(Of Integer, Integer)
+    Private statoInternazionali As New Dictionary(Of Integer, String)
 
     ''' <summary>
     ''' Maps the quick-command list index (keys 0 to 28 with no gaps) to its numeric id; key 0 maps

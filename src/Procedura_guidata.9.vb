@@ -293,7 +293,7 @@ Partial Public Class Procedura_guidata
 
     ' Sub di uscita dal programma
     '############################################################################
-    Private Sub Procedura_guidata_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Procedura_guidata_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' The device is reset on both answers. If the exit is not confirmed, the wizard also
         ' returns to state 0, and the close is cancelled.

@@ -72,7 +72,7 @@ Partial Public Class Procedura_guidata
     Private tabs As TabPage()
     Private stato As Integer
 
-    Private Sub Procedura_guidata_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Procedura_guidata_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim i As Integer
         ' This local Version shadows the firmwareVers field, so the label shows the program's
         ' assembly version, not the device firmware.
@@ -173,7 +173,7 @@ Partial Public Class Procedura_guidata
         Return shift_valore
     End Function
 
-    Private Sub Procedura_guidata_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Procedura_guidata_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         If mCom.Serial_isOpen Then mCom.Serial_Close()
     End Sub
 
