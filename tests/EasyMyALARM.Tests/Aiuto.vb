@@ -14,6 +14,9 @@ Module Aiuto
         Dim f As New Procedura_guidata
         f.Show()
         Application.DoEvents()
+        ' Il programma cerca la configurazione predefinita accanto al suo eseguibile; nei test
+        ' l'eseguibile e' quello dell'esecutore dei test.
+        Procedura_guidata.default_ini_avanzata = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default_avanzata.balarm")
         Return f
     End Function
 
@@ -27,6 +30,25 @@ Module Aiuto
 
     Function Chiama(ByVal f As Object, ByVal nome As String, ParamArray argomenti As Object()) As Object
         Return f.GetType().GetMethod(nome, FLAGS).Invoke(f, argomenti)
+    End Function
+
+    'attende, elaborando gli eventi, finche' la condizione vale (al piu' secondi)
+    Function Attendi(ByVal condizione As Func(Of Boolean), Optional ByVal secondi As Integer = 10) As Boolean
+        Dim limite As Date = Now.AddSeconds(secondi)
+        While Now < limite
+            Application.DoEvents()
+            If condizione() Then Return True
+            Threading.Thread.Sleep(20)
+        End While
+        Return condizione()
+    End Function
+
+    'procedura connessa alla centralina con la ricerca automatica: pagina 3
+    Function ProceduraConnessa() As Procedura_guidata
+        Dim f As Procedura_guidata = NuovaProcedura()
+        f.btnAvanti.PerformClick()
+        f.btnRicercaAut.PerformClick()
+        Return f
     End Function
 
     'pagina mostrata dalla procedura: l'indice in tabs() della pagina nel controllo Tab
@@ -44,6 +66,10 @@ Class Risponditore
 
     Public ReadOnly Messaggi As New List(Of String)
     Public Conferma As Boolean = True
+    'file da scegliere nelle finestre Apri / Salva (Nothing: Annulla)
+    Public FileDaScegliere As String
+    'valore da dare nella finestra del nuovo valore di contatore e totalizzatore
+    Public NuovoValore As Decimal = 0
     Private WithEvents timer As New Timer With {.Interval = 50}
 
     Public Sub New()
@@ -52,6 +78,21 @@ Class Risponditore
 
     Private Sub timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timer.Tick
         For Each finestra As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If finestra.GetType().FullName = "System.Windows.Forms.CommonDialog+DialogForm" AndAlso finestra.Visible Then
+                ' Finestra di file di Mono: nome del file nella prima casella, poi Salva/Apri o Annulla.
+                Dim pulsanti As List(Of Button) = finestra.Controls.OfType(Of Button).ToList()
+                If FileDaScegliere Is Nothing Then
+                    pulsanti(0).PerformClick()
+                Else
+                    finestra.Controls.OfType(Of ComboBox).First(Function(c) c.Top = pulsanti(1).Top).Text = FileDaScegliere
+                    pulsanti(1).PerformClick()
+                End If
+            End If
+            Dim contatore As frmSetContatore = TryCast(finestra, frmSetContatore)
+            If contatore IsNot Nothing AndAlso contatore.Visible Then
+                contatore.numNewVal.Value = NuovoValore
+                contatore.btnOk.PerformClick()
+            End If
             Dim msg As frmVisualizzaMessaggio = TryCast(finestra, frmVisualizzaMessaggio)
             If msg IsNot Nothing AndAlso msg.Visible Then
                 Messaggi.Add(msg.txtMessaggio.Text)
@@ -66,6 +107,54 @@ Class Risponditore
 
     Public Sub Dispose() Implements IDisposable.Dispose
         timer.Stop()
+    End Sub
+
+End Class
+
+' Il sostituto della centralina (stubs/Centralina) su una coppia di pseudo-terminali: l'estremo
+' /dev/ttyUSB0 e' la porta che il programma trova.
+Class Unita
+    Implements IDisposable
+
+    Public Const PORTA As String = "/dev/ttyUSB0"
+    Public Const ESTREMO As String = "/tmp/easymyalarm-unit"
+    Public ReadOnly Righe As New List(Of String)
+    Private socat As Process
+    Private centralina As Process
+
+    Public Sub New(Optional ByVal build As Integer = 1010)
+        Dim radice As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../.."))
+        socat = Process.Start(New ProcessStartInfo("socat", String.Format("pty,raw,echo=0,link={0} pty,raw,echo=0,link={1}", PORTA, ESTREMO)) With {.UseShellExecute = False})
+        For i As Integer = 1 To 50
+            If IO.File.Exists(ESTREMO) AndAlso IO.File.Exists(PORTA) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Dim avvio As New ProcessStartInfo("mono", String.Format("""{0}"" {1} {2}", IO.Path.Combine(radice, "stubs/Centralina/bin/Centralina.exe"), ESTREMO, build)) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        avvio.EnvironmentVariables.Remove("LD_PRELOAD")
+        centralina = Process.Start(avvio)
+        AddHandler centralina.OutputDataReceived, Sub(s, e)
+                                                      SyncLock Righe
+                                                          If e.Data IsNot Nothing Then Righe.Add(e.Data)
+                                                      End SyncLock
+                                                  End Sub
+        centralina.BeginOutputReadLine()
+        For i As Integer = 1 To 100
+            SyncLock Righe
+                If Righe.Count > 0 Then Exit For
+            End SyncLock
+            Threading.Thread.Sleep(100)
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not centralina.HasExited Then centralina.Kill()
+        centralina.WaitForExit()
+        If Not socat.HasExited Then socat.Kill()
+        socat.WaitForExit()
+        For i As Integer = 1 To 50
+            If Not IO.File.Exists(PORTA) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
     End Sub
 
 End Class

@@ -5,8 +5,7 @@ Public Class ProceduraGuidataTest
 
     <Fact>
     Sub AvvioAvantiIndietroHomeEChiusura()
-        Dim f As Procedura_guidata = NuovaProcedura()
-        Using r As New Risponditore
+        Using r As New Risponditore, f As Procedura_guidata = NuovaProcedura()
             Assert.Equal(0, PaginaMostrata(f))
             Assert.Matches("^VER \d+\.\d+$", f.Label_version.Text)
             Assert.Equal(Global.EasyMyALARM.My.Resources.StNonConnesso, f.txtStato.Text)
