@@ -50,7 +50,7 @@ Partial Public Class Procedura_guidata
                     setconnParams()
                     ' An empty reply means the unit did not answer. In that case nothing local is
                     ' cleared and the file is not opened.
-                    Dim Registri_risposta As Byte() = mRtu.Write_Single_Register(259, 65332) 'chiamo funzione che cancella la rubrica
+                    Dim Registri_risposta As Byte() = mRtu.Write_Single_Register(202, 65332) 'chiamo funzione che cancella la rubrica
                     If Registri_risposta.Length = 0 Then
                         erroreRubrica()
                         Exit Sub
@@ -260,7 +260,7 @@ Partial Public Class Procedura_guidata
 
 
         Catch ex As Exception
-            mCom.Serial_Close()
+            erroreRubrica()
             ProgressBar2.Value = 0 'azzero la barra
         End Try
     End Sub

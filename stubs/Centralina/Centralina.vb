@@ -10,7 +10,7 @@ Module Centralina
     Private registri(65535) As Integer
     Private orologioBase As Long          'secondi dal 2000-01-01 quando il PC segna orologioRif (all'accensione 0)
     Private orologioRif As Date = Now
-    Private rubrica(249) As String        'rubrica della SIM: 250 posizioni
+    Private rubrica(249)() As Integer     'rubrica della SIM: 250 posizioni, ogni numero nei 9 registri 215-223
 
     Sub Main(ByVal args As String())
         ' configurazione iniziale (registri.txt accanto all'eseguibile), poi i valori di stato
@@ -134,10 +134,37 @@ Module Centralina
                 registri(&HC9) = registri(119)
             Case &HFF04, &HFF02
                 'fine dell'invio della configurazione: accettato
+            Case 65328  'legge in 215-223 la posizione scritta in 213
+                Dim numero As Integer() = rubrica(registri(213) - 1)
+                For i As Integer = 0 To 8
+                    registri(215 + i) = If(numero Is Nothing, 0, numero(i))
+                Next
+                registri(213) = &H8000
+            Case 65329  'memorizza il numero di 215-223; con lunghezza 0 cancella la posizione del byte basso
+                If registri(215) \ 256 = 0 Then
+                    rubrica((registri(215) And 255) - 1) = Nothing
+                    registri(213) = &H8000
+                ElseIf Array.IndexOf(rubrica, Nothing) < 0 Then
+                    registri(213) = &H4000
+                Else
+                    Dim numero(8) As Integer
+                    Array.Copy(registri, 215, numero, 0, 9)
+                    rubrica(Array.IndexOf(rubrica, Nothing)) = numero
+                    registri(213) = &H8000
+                End If
+            Case 65332  'cancella la rubrica
+                Array.Clear(rubrica, 0, rubrica.Length)
+                registri(213) = &H8000
             Case Else
                 Console.WriteLine("comando {0} non gestito", codice)
                 Return
         End Select
+        'in 214 (byte alto) le posizioni fino all'ultima occupata
+        Dim ultima As Integer = 250
+        While ultima > 0 AndAlso rubrica(ultima - 1) Is Nothing
+            ultima -= 1
+        End While
+        registri(214) = ultima * 256
         Console.WriteLine("comando {0} eseguito", codice)
     End Sub
 

@@ -51,6 +51,15 @@ Module Aiuto
         Return f
     End Function
 
+    'dalla pagina 3, nuova configurazione e Avanti fino alla pagina 33 (rubrica), con la rubrica abilitata
+    Sub VaiAllaRubrica(ByVal f As Procedura_guidata)
+        f.btnNuovaCfg.PerformClick()
+        While PaginaMostrata(f) <> 33
+            f.btnAvanti.PerformClick()
+        End While
+        f.comboAbilRubrica.SelectedIndex = 1
+    End Sub
+
     'pagina mostrata dalla procedura: l'indice in tabs() della pagina nel controllo Tab
     Function PaginaMostrata(ByVal f As Procedura_guidata) As Integer
         Dim tabs As TabPage() = Campo(f, "tabs")
@@ -144,6 +153,12 @@ Class Unita
             End SyncLock
             Threading.Thread.Sleep(100)
         Next
+    End Sub
+
+    'ferma solo la centralina: la porta resta, ma nessuno risponde
+    Public Sub FermaCentralina()
+        If Not centralina.HasExited Then centralina.Kill()
+        centralina.WaitForExit()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
