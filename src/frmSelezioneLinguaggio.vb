@@ -22,7 +22,7 @@ Public Class frmSelezioneLinguaggio
         Me.ClientSize = New Size(300, 100)
 
         lingue.Add("it")
-        For Each cartella As String In IO.Directory.GetDirectories(IO.Path.GetDirectoryName(Application.ExecutablePath))
+        For Each cartella As String In IO.Directory.GetDirectories(IO.Path.GetDirectoryName(GetType(frmSelezioneLinguaggio).Assembly.Location))
             If IO.File.Exists(IO.Path.Combine(cartella, "EasyMyALARM.resources.dll")) Then lingue.Add(IO.Path.GetFileName(cartella))
         Next
 

@@ -77,6 +77,8 @@ Class Risponditore
     Public Conferma As Boolean = True
     'file da scegliere nelle finestre Apri / Salva (Nothing: Annulla)
     Public FileDaScegliere As String
+    'lingua da scegliere nella finestra della lingua (nome della cultura)
+    Public Lingua As String
     'valore da dare nella finestra del nuovo valore di contatore e totalizzatore
     Public NuovoValore As Decimal = 0
     Private WithEvents timer As New Timer With {.Interval = 50}
@@ -96,6 +98,11 @@ Class Risponditore
                     finestra.Controls.OfType(Of ComboBox).First(Function(c) c.Top = pulsanti(1).Top).Text = FileDaScegliere
                     pulsanti(1).PerformClick()
                 End If
+            End If
+            Dim lingue As frmSelezioneLinguaggio = TryCast(finestra, frmSelezioneLinguaggio)
+            If lingue IsNot Nothing AndAlso lingue.Visible Then
+                lingue.cmbLingua.SelectedIndex = lingue.cmbLingua.Items.IndexOf(Globalization.CultureInfo.GetCultureInfo(Lingua).NativeName)
+                lingue.btnOk.PerformClick()
             End If
             Dim contatore As frmSetContatore = TryCast(finestra, frmSetContatore)
             If contatore IsNot Nothing AndAlso contatore.Visible Then
