@@ -51,14 +51,33 @@ Module Aiuto
         Return f
     End Function
 
+    'Avanti fino alla pagina indicata
+    Sub AvantiFinoA(ByVal f As Procedura_guidata, ByVal pagina As Integer)
+        For i As Integer = 1 To 30
+            If PaginaMostrata(f) = pagina Then Return
+            f.btnAvanti.PerformClick()
+        Next
+        Assert.Equal(pagina, PaginaMostrata(f))
+    End Sub
+
     'dalla pagina 3, nuova configurazione e Avanti fino alla pagina 33 (rubrica), con la rubrica abilitata
     Sub VaiAllaRubrica(ByVal f As Procedura_guidata)
         f.btnNuovaCfg.PerformClick()
-        While PaginaMostrata(f) <> 33
-            f.btnAvanti.PerformClick()
-        End While
+        AvantiFinoA(f, 33)
         f.comboAbilRubrica.SelectedIndex = 1
     End Sub
+
+    'procedura offline sulla pagina 3
+    Function ProceduraOffline() As Procedura_guidata
+        Dim f As Procedura_guidata = NuovaProcedura()
+        f.btnAvanti.PerformClick()
+        f.btnOffline.PerformClick()
+        Return f
+    End Function
+
+    Function NuovoFile(ByVal estensione As String) As String
+        Return IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & estensione)
+    End Function
 
     'pagina mostrata dalla procedura: l'indice in tabs() della pagina nel controllo Tab
     Function PaginaMostrata(ByVal f As Procedura_guidata) As Integer
