@@ -329,7 +329,7 @@ Partial Public Class Procedura_guidata
             For i As Integer = 0 To coms.Length - 1
                 If Me.checkConnected(coms(i)) Then
                     txtStato.Text = My.Resources.StNonConnesso()
-                    Return False
+                    Return True
                 End If
             Next
         End If

@@ -14,9 +14,6 @@ Module Aiuto
         Dim f As New Procedura_guidata
         f.Show()
         Application.DoEvents()
-        ' Il programma cerca la configurazione predefinita accanto al suo eseguibile; nei test
-        ' l'eseguibile e' quello dell'esecutore dei test.
-        Procedura_guidata.default_ini_avanzata = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "default_avanzata.balarm")
         Return f
     End Function
 
@@ -151,19 +148,23 @@ End Class
 Class Unita
     Implements IDisposable
 
-    Public Const PORTA As String = "/dev/ttyUSB0"
     Public Const ESTREMO As String = "/tmp/easymyalarm-unit"
+    Public ReadOnly Porta As String
     Public ReadOnly Righe As New List(Of String)
     Private socat As Process
     Private centralina As Process
 
-    Public Sub New(Optional ByVal build As Integer = 1010)
+    'conCentralina False: la porta c'e' ma nessuno risponde
+    Public Sub New(Optional ByVal build As Integer = 1010, Optional ByVal porta As String = "/dev/ttyUSB0", Optional ByVal conCentralina As Boolean = True)
+        Me.Porta = porta
+        TogliCollegamenti()
         Dim radice As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../.."))
-        socat = Process.Start(New ProcessStartInfo("socat", String.Format("pty,raw,echo=0,link={0} pty,raw,echo=0,link={1}", PORTA, ESTREMO)) With {.UseShellExecute = False})
+        socat = Process.Start(New ProcessStartInfo("socat", String.Format("pty,raw,echo=0,link={0} pty,raw,echo=0,link={1}", porta, ESTREMO)) With {.UseShellExecute = False})
         For i As Integer = 1 To 50
-            If IO.File.Exists(ESTREMO) AndAlso IO.File.Exists(PORTA) Then Exit For
+            If IO.File.Exists(ESTREMO) AndAlso IO.File.Exists(porta) Then Exit For
             Threading.Thread.Sleep(100)
         Next
+        If Not conCentralina Then Return
         Dim avvio As New ProcessStartInfo("mono", String.Format("""{0}"" {1} {2}", IO.Path.Combine(radice, "stubs/Centralina/bin/Centralina.exe"), ESTREMO, build)) With {.UseShellExecute = False, .RedirectStandardOutput = True}
         avvio.EnvironmentVariables.Remove("LD_PRELOAD")
         centralina = Process.Start(avvio)
@@ -183,19 +184,22 @@ Class Unita
 
     'ferma solo la centralina: la porta resta, ma nessuno risponde
     Public Sub FermaCentralina()
-        If Not centralina.HasExited Then centralina.Kill()
+        If centralina Is Nothing OrElse centralina.HasExited Then Return
+        centralina.Kill()
         centralina.WaitForExit()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Not centralina.HasExited Then centralina.Kill()
-        centralina.WaitForExit()
+        FermaCentralina()
         If Not socat.HasExited Then socat.Kill()
         socat.WaitForExit()
-        For i As Integer = 1 To 50
-            If Not IO.File.Exists(PORTA) Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
+        TogliCollegamenti()
+    End Sub
+
+    'socat fermato cosi' non toglie i suoi collegamenti alla porta
+    Private Sub TogliCollegamenti()
+        IO.File.Delete(Porta)
+        IO.File.Delete(ESTREMO)
     End Sub
 
 End Class

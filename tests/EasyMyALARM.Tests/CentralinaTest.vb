@@ -11,7 +11,7 @@ Public Class CentralinaTest
                 Assert.Equal(3, PaginaMostrata(f))
                 Assert.Equal(Testi.StConnesso & "1010", f.txtStato.Text)
                 Assert.Equal({Testi.TrovatoZ}, r.Messaggi)
-                Assert.Equal(Unita.PORTA, f.cmbModbusCom.SelectedItem)
+                Assert.Equal(u.Porta, f.cmbModbusCom.SelectedItem)
             End Using
         End Using
     End Sub
@@ -91,6 +91,30 @@ Public Class CentralinaTest
                 Assert.True(Attendi(Function() PaginaMostrata(f) = 1, 20))
                 Assert.Contains(Testi.CambioParModbus, r.Messaggi)
             End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Sub InviaDallUltimaPagina()
+        Using u As New Unita, r As New Risponditore, f As Procedura_guidata = ProceduraConnessa()
+            f.btnNuovaCfg.PerformClick()
+            AvantiFinoA(f, 35)
+            f.Btn_InviaCfg.PerformClick()
+            Assert.Equal(Testi.SendOk, r.Messaggi.Last())
+        End Using
+    End Sub
+
+    ' Offline l'invio cerca prima la centralina, poi invia.
+    <Fact>
+    Sub InvioOfflineCercaPrimaLaCentralina()
+        Using u As New Unita, r As New Risponditore, f As Procedura_guidata = ProceduraOffline()
+            f.btnModCfg.PerformClick()
+            r.FileDaScegliere = Procedura_guidata.default_ini_avanzata
+            f.btnLoadFile.PerformClick()
+            Assert.Equal(7, PaginaMostrata(f))
+            f.btnSendStrum.PerformClick()
+            Assert.Equal(Testi.SendOk, r.Messaggi.Last())
+            Assert.Contains("lettura di 3 registri da 0", u.Righe)
         End Using
     End Sub
 

@@ -31,4 +31,13 @@ Public Class ProceduraGuidataTest
         End Using
     End Sub
 
+    <Fact>
+    Sub EasySetupInitLasciaSoloIlMenuFile()
+        Using f As Procedura_guidata = NuovaProcedura()
+            f.EasySetupInit()
+            f.EasySetupInit()
+            Assert.Equal({f.FileToolStripMenuItem1}, f.MenuStrip1.Items.Cast(Of ToolStripItem)())
+        End Using
+    End Sub
+
 End Class
