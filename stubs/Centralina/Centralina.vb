@@ -4,6 +4,7 @@
 ' rilegge, ed esegue i comandi scritti nel registro 202. Stampa una riga per ogni richiesta.
 ' Uso: Centralina.exe <percorso della porta> [build del firmware]
 Imports System.IO
+Imports SerialModbusRTU.Modbus
 
 Module Centralina
 
@@ -26,7 +27,7 @@ Module Centralina
         registri(&HC8) = 1 : registri(&HC9) = 5000      'totalizzatore 1
         registri(&HCB) = 1234         'password
         registri(&HCC) = 5            'segnale GSM, 0..7
-        registri(193) = &H205         'LED: rete, registrata, SIM
+        registri(193) = &H4           'LED: registrata sulla rete GSM
         registri(&HD0) = &H200        '2 decimali
         registri(&HD2) = 1            'moltiplicatore
 
@@ -61,7 +62,7 @@ Module Centralina
             If buffer.Count < lunghezza Then Return False
         End If
         Dim richiesta As Byte() = buffer.GetRange(0, lunghezza).ToArray()
-        Dim crc As Integer = CRC16(richiesta, lunghezza - 2)
+        Dim crc As Integer = clsModbus.CRC16(richiesta, lunghezza - 2)
         If richiesta(lunghezza - 2) <> (crc And 255) OrElse richiesta(lunghezza - 1) <> crc \ 256 OrElse richiesta(0) <> 1 Then
             'non e' una richiesta per noi: si scarta un byte e si riallinea
             buffer.RemoveAt(0)
@@ -110,7 +111,7 @@ Module Centralina
     End Function
 
     Private Function ConCRC(ByVal pdu As List(Of Byte)) As Byte()
-        Dim crc As Integer = CRC16(pdu.ToArray(), pdu.Count)
+        Dim crc As Integer = clsModbus.CRC16(pdu.ToArray(), pdu.Count)
         pdu.Add(CByte(crc And 255))
         pdu.Add(CByte(crc \ 256))
         Return pdu.ToArray()
@@ -173,20 +174,5 @@ Module Centralina
         registri(&H93) = CInt((secondi \ 65536) And &HFFFF)
         registri(&H94) = CInt(secondi And &HFFFF)
     End Sub
-
-    Private Function CRC16(ByVal dati As Byte(), ByVal lunghezza As Integer) As Integer
-        Dim crc As Integer = &HFFFF
-        For i As Integer = 0 To lunghezza - 1
-            crc = crc Xor dati(i)
-            For b As Integer = 1 To 8
-                If (crc And 1) <> 0 Then
-                    crc = (crc >> 1) Xor &HA001
-                Else
-                    crc >>= 1
-                End If
-            Next
-        Next
-        Return crc
-    End Function
 
 End Module
