@@ -13,7 +13,7 @@ Namespace Global.SerialBootloader
         End Enum
 
         'byte del firmware per indirizzo
-        Public ReadOnly Memoria As New SortedDictionary(Of Long, Byte)
+        Private ReadOnly memoria As New SortedDictionary(Of Long, Byte)
         Private progresso As Integer
 
         'percentuale del file letta
@@ -23,7 +23,7 @@ Namespace Global.SerialBootloader
 
         Public Function OpenHexFile(ByVal dialogo As OpenFileDialog) As FileOpenResult
             progresso = 0
-            Memoria.Clear()
+            memoria.Clear()
             Try
                 Dim righe As String() = File.ReadAllLines(dialogo.FileName)
                 Dim base As Long = 0
@@ -42,7 +42,7 @@ Namespace Global.SerialBootloader
                     Select Case dati(3)
                         Case 0
                             For i As Integer = 0 To dati(0) - 1
-                                Memoria(base + indirizzo + i) = dati(4 + i)
+                                memoria(base + indirizzo + i) = dati(4 + i)
                             Next
                         Case 1
                             progresso = 100
