@@ -136,13 +136,19 @@ Module Centralina
             Case &HFF04, &HFF02
                 'fine dell'invio della configurazione: accettato
             Case 65328  'legge in 215-223 la posizione scritta in 213
-                Dim numero As Integer() = rubrica(registri(213) - 1)
-                For i As Integer = 0 To 8
-                    registri(215 + i) = If(numero Is Nothing, 0, numero(i))
-                Next
-                registri(213) = &H8000
+                If FuoriRubrica(registri(213)) Then
+                    registri(213) = &H1000  'posizione inesistente: ne' eseguito ne' rubrica piena
+                Else
+                    Dim numero As Integer() = rubrica(registri(213) - 1)
+                    For i As Integer = 0 To 8
+                        registri(215 + i) = If(numero Is Nothing, 0, numero(i))
+                    Next
+                    registri(213) = &H8000
+                End If
             Case 65329  'memorizza il numero di 215-223; con lunghezza 0 cancella la posizione del byte basso
-                If registri(215) \ 256 = 0 Then
+                If registri(215) \ 256 = 0 AndAlso FuoriRubrica(registri(215) And 255) Then
+                    registri(213) = &H1000
+                ElseIf registri(215) \ 256 = 0 Then
                     rubrica((registri(215) And 255) - 1) = Nothing
                     registri(213) = &H8000
                 ElseIf Array.IndexOf(rubrica, Nothing) < 0 Then
@@ -168,6 +174,10 @@ Module Centralina
         registri(214) = ultima * 256
         Console.WriteLine("comando {0} eseguito", codice)
     End Sub
+
+    Private Function FuoriRubrica(ByVal posizione As Integer) As Boolean
+        Return posizione < 1 OrElse posizione > rubrica.Length
+    End Function
 
     Private Sub AggiornaOrologio()
         Dim secondi As Long = orologioBase + CLng((Now - orologioRif).TotalSeconds)

@@ -98,6 +98,12 @@ Public Class RubricaTest
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".mySIM")
         Using u As New Unita, r As New Risponditore, f As Procedura_guidata = ProceduraConnessa()
             VaiAllaRubrica(f)
+            'un numero vuoto e' rifiutato dalla centralina, che continua a rispondere
+            Aggiungi(f, "")
+            Assert.Contains(Testi.AccessoRubricaFallito, r.Messaggi)
+            Aggiungi(f, "+393331112222")
+            f.btnLeggiTuttaRubrica.PerformClick()
+            Assert.Equal({"1 +393331112222"}, Elenco(f))
             u.FermaCentralina()
             r.FileDaScegliere = file
             For Each pulsante As Button In {f.btnLeggiTuttaRubrica, f.btnAggiungiRubrica, f.btnCancellaRubrica, f.btnCancellaTuttaRubrica, f.btnEsportaRubrica, f.btnImportaRubrica}
