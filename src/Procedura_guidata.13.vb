@@ -53,16 +53,9 @@ Partial Public Class Procedura_guidata
     Private Sub ComboBoxAlarmEnableVreteR_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxAlarmEnableVreteR.SelectedIndexChanged
         AlarmVrete()
     End Sub
-    ''' <summary>
-    ''' There is no Handles clause, so this runs only if it is attached with AddHandler. Otherwise
-    ''' this check box does not rerun AlarmVrete.
-    ''' </summary>
     Private Sub CheckBoxInviaSMSVreteR_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxInviaSMSVreteR.CheckedChanged
         AlarmVrete()
     End Sub
-    ''' <summary>
-    ''' There is no Handles clause here either, so it runs only if it is attached with AddHandler.
-    ''' </summary>
     Private Sub CheckBoxEsegueAzioneVReteR_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxEsegueAzioneVReteR.CheckedChanged
         AlarmVrete()
     End Sub
@@ -73,12 +66,12 @@ Partial Public Class Procedura_guidata
 #End Region
 
     ''' <summary>
-    ''' Steps back one wizard page. There is no Handles clause, so it runs only when attached with
-    ''' AddHandler. A state that matches no branch leaves stato unchanged, and nuovaTab still runs.
+    ''' Steps back one wizard page. A state that matches no branch leaves stato unchanged, and
+    ''' nuovaTab still runs.
     ''' </summary>
     Private Sub btnIndietro2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIndietro2.Click
-        ' The branches for 3, 4, 6, 7, 8, 10 and 43 disable Next. Of these, 3, 6, 7 and 43 also
-        ' show the not-connected status.
+        ' The branch for 1 goes back to the start page and enables Next. The branches for 3, 4, 6,
+        ' 7, 8, 10 and 43 disable Next. Of these, 3, 6, 7 and 43 also show the not-connected status.
         If stato = 1 Then
             stato = 0
             btnIndietro2.Enabled = False
