@@ -396,8 +396,8 @@ Partial Public Class Procedura_guidata
         Timer4.Stop()
         If TextBoxOUT1.Text = My.Resources.Resources.OUT_Chiuso Then 'Apri OUT
             data = mRtu.Write_Single_Register(202, 256)
-            ' An empty reply counts as a failure, but the success message below is shown either
-            ' way.
+            ' An empty reply counts as a failure, and the success message below is then not
+            ' shown.
             If data.Length = 0 Then
                 sendModbusError(Nothing, True)
             End If
@@ -407,7 +407,7 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, True)
             End If
         End If
-        visualizzaMsg(My.Resources.Resources.OperazioneEseguita)
+        If data.Length <> 0 Then visualizzaMsg(My.Resources.Resources.OperazioneEseguita)
         Timer4.Start()
     End Sub
 
@@ -427,6 +427,11 @@ Partial Public Class Procedura_guidata
         mCom.Serial_Open(cmbModbusCom.SelectedItem, 38400, IO.Ports.Parity.None, 8, IO.Ports.StopBits.One, 300, IO.Ports.Handshake.None)
 
         regs = mRtu.Read_Holding_Registers(208, 1)
+        If regs.Length = 0 Then
+            rcvModbusError(Nothing)
+            Timer4.Start()
+            Return
+        End If
 
         ' Bits 8-9 of register 208 hold the number of decimals, 0 to 3: a register value of 512
         ' gives 2. This matches the layout written by imposta_pesi_impulsi.
@@ -482,7 +487,7 @@ Partial Public Class Procedura_guidata
         If data.Length = 0 Then
             sendModbusError(Nothing, True)
         End If
-        visualizzaMsg(My.Resources.Resources.OperazioneEseguita)
+        If data.Length <> 0 Then visualizzaMsg(My.Resources.Resources.OperazioneEseguita)
         Timer4.Start()
     End Sub
 
@@ -588,7 +593,12 @@ Partial Public Class Procedura_guidata
         ' The seconds go to registers 145-146 before the code is written to 202, so the value is
         ' in place when the code arrives.
         data = mRtu.Write_Multiple_Register(145, 2, regs)
-        data = mRtu.Write_Single_Register(202, 65296)
+        If data.Length = 0 Then
+            sendModbusError(Nothing, True)
+        Else
+            data = mRtu.Write_Single_Register(202, 65296)
+            If data.Length = 0 Then sendModbusError(Nothing, True)
+        End If
         System.Threading.Thread.Sleep(500)
 
         Timer4.Start()
@@ -604,6 +614,11 @@ Partial Public Class Procedura_guidata
         mCom.Serial_Open(cmbModbusCom.SelectedItem, 38400, IO.Ports.Parity.None, 8, IO.Ports.StopBits.One, 300, IO.Ports.Handshake.None)
 
         regs = mRtu.Read_Holding_Registers(208, 1)
+        If regs.Length = 0 Then
+            rcvModbusError(Nothing)
+            Timer4.Start()
+            Return
+        End If
 
         Dim decim As Integer = (regs(0) And &H300) / 256
 
@@ -741,13 +756,15 @@ Partial Public Class Procedura_guidata
     'GESTIONE PESI IMPULSI
 
     Public Sub read_pesi_impulsi(ByRef values As Integer())
-        comboPesatura1.SelectedIndex = 0
+        ' values(0) has the layout written by imposta_pesi_impulsi: bit 15 is the comboPesatura1
+        ' index and bits 8-9 the decimals.
+        comboPesatura1.SelectedIndex = (values(0) And &H8000) \ 32768
         ' Setting Value or SelectedIndex to its current value raises no change event. Calling the
         ' handlers directly makes sure DecimalPlaces and the dependent controls follow.
         comboPesatura1_SelectedIndexChanged(Nothing, Nothing)
-        numUpDownDecimal1.Value = 0
+        numUpDownDecimal1.Value = (values(0) And &H300) \ 256
         numUpDownDecimal1_ValueChanged(Nothing, Nothing)
-        ' numUpDownDecimal1 has just been set to 0, so values(2) is shown unscaled.
+        ' The pulse weight is scaled back by the decimals: 25 with 2 decimals shows 0.25.
         NumericUpDownPesoImpulsoCount1.Value = values(2) / (10 ^ numUpDownDecimal1.Value)
     End Sub
 

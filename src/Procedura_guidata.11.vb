@@ -63,21 +63,22 @@ Partial Public Class Procedura_guidata
 
 
                         Dim filePath As String = dialog.FileName
-                        Dim rubricaFile As StreamReader = My.Computer.FileSystem.OpenTextFileReader(filePath)
-                        Dim riga As String
-                        Dim i = 0
-                        Do
-                            riga = rubricaFile.ReadLine()
-                            If Not riga Is Nothing Then
-                                addRubrica(riga)
-                                ' The group ends every iteration disabled, as addRubrica's
-                                ' setconnParams leaves it. It is re-enabled only after the last
-                                ' line.
-                                DratefenGroupBoxRubricaEstesa.Enabled = True
-                                DratefenGroupBoxRubricaEstesa.Enabled = False
-                            End If
-                        Loop Until riga Is Nothing
-                        rubricaFile.Close()
+                        ' Using closes the file also when a line fails.
+                        Using rubricaFile As StreamReader = My.Computer.FileSystem.OpenTextFileReader(filePath)
+                            Dim riga As String
+                            Dim i = 0
+                            Do
+                                riga = rubricaFile.ReadLine()
+                                If Not riga Is Nothing Then
+                                    addRubrica(riga)
+                                    ' The group ends every iteration disabled, as addRubrica's
+                                    ' setconnParams leaves it. It is re-enabled only after the last
+                                    ' line.
+                                    DratefenGroupBoxRubricaEstesa.Enabled = True
+                                    DratefenGroupBoxRubricaEstesa.Enabled = False
+                                End If
+                            Loop Until riga Is Nothing
+                        End Using
 
                         DratefenGroupBoxRubricaEstesa.Enabled = True
 
@@ -280,9 +281,9 @@ Partial Public Class Procedura_guidata
 
             DratefenGroupBoxRubricaEstesa.Enabled = True
         Catch ex As Exception
-            ' Any exception also ends with the full-book message, after the port is closed.
+            ' Any exception ends with the access-failed message, after the port is closed.
             mCom.Serial_Close()
-            visualizzaMsg(My.Resources.RubricaPiena)
+            visualizzaMsg(My.Resources.AccessoRubricaFallito)
             DratefenGroupBoxRubricaEstesa.Enabled = True
         End Try
 

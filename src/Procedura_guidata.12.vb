@@ -97,7 +97,7 @@ Partial Public Class Procedura_guidata
         codiciInternazionali.Add(79, "+34")
         codiciInternazionali.Add(80, "+46")
         codiciInternazionali.Add(81, "+41")
-        codiciInternazionali.Add(82, "+866")
+        codiciInternazionali.Add(82, "+886")
         codiciInternazionali.Add(83, "+66")
         codiciInternazionali.Add(84, "+216")
         codiciInternazionali.Add(85, "+90")
@@ -345,12 +345,12 @@ Partial Public Class Procedura_guidata
         End If
 
 
-        If CheckBoxInviaSMSIN1.Checked = True Then
-            LabelTestoSMS1.Enabled = True
-            TextBoxAlarmTextIN1.Enabled = True
+        If CheckBoxInviaSMSIN1R.Checked = True Then
+            LabelTestoSMS1R.Enabled = True
+            TextBoxAlarmTextIN1R.Enabled = True
         Else
-            LabelTestoSMS1.Enabled = False
-            TextBoxAlarmTextIN1.Enabled = False
+            LabelTestoSMS1R.Enabled = False
+            TextBoxAlarmTextIN1R.Enabled = False
         End If
 
         If CheckBoxEseguiAzioneIN1R.Checked = True Then

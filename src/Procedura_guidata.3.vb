@@ -17,13 +17,13 @@ Partial Public Class Procedura_guidata
         End Try
     End Function
     ''' <summary>
-    ''' Selection is restored by index only, from the text after the first comma. An empty or
-    ''' unparsable string leaves the selection unchanged.
+    ''' Selection is restored by index only, from the text after the last comma, so an item
+    ''' text may itself hold commas. An empty or unparsable string leaves the selection unchanged.
     ''' </summary>
     Private Sub decodeCmb(ByRef c As ComboBox, s As String)
         Try
             Dim a As String
-            a = s.Substring(s.IndexOf(",") + 1)
+            a = s.Substring(s.LastIndexOf(",") + 1)
             c.SelectedIndex = CInt(a)
         Catch ex As Exception
 

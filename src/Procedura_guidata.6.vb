@@ -215,9 +215,9 @@ Partial Public Class Procedura_guidata
                 Datain(0) = Datain(0) + (ComboBoxPin.SelectedIndex * 2) + (ComboBoxRedirezioneSMS.SelectedIndex * 4) + (ComboBoxCreditMode.SelectedIndex * 8) + (comboAbilRubrica.SelectedIndex * 64)
             Else
                 ' The data SIM branch sets the same bits 16 and 32 as the voice branch. The extra
-                ' bits 32*8 = 256 and 32*16 = 512 both come from ComboBoxRingAckDati, so index 1
-                ' there sets 16 + 256 + 512 = 784.
-                Datain(0) = 0 + (ComboBoxRingAckDati.SelectedIndex * 16) + (ComboBoxSmsAckDati.SelectedIndex * 32) + (ComboBoxRingAckDati.SelectedIndex * 32 * 8) + (ComboBoxRingAckDati.SelectedIndex * 32 * 16)
+                ' bits 32*8 = 256 and 32*16 = 512 come from ComboBoxRingAckDati and
+                ' ComboBoxSmsAckDati, as option 1 does for the voice combos.
+                Datain(0) = 0 + (ComboBoxRingAckDati.SelectedIndex * 16) + (ComboBoxSmsAckDati.SelectedIndex * 32) + (ComboBoxRingAckDati.SelectedIndex * 32 * 8) + (ComboBoxSmsAckDati.SelectedIndex * 32 * 16)
                 Datain(0) = Datain(0) + (ComboBoxPin.SelectedIndex * 2) + (ComboBoxRedirezioneSMS.SelectedIndex * 4) + (ComboBoxCreditMode.SelectedIndex * 8) + (comboAbilRubrica.SelectedIndex * 64)
             End If
             info = mRtu.Write_Multiple_Register(130, 1, Datain)
@@ -429,6 +429,8 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, sh)
                 Return False
             End If
+            ' The Monday slot held the value for 179 and is cleared again.
+            Datain(0) = 0
             ' Registers 180 to 186 are Monday to Sunday. In each day register, bit 16 stands for
             ' timer 1, 32 for timer 2, 64 for timer 3 and 128 for timer 4.
             If CheckBoxLunTimer1.Checked Then

@@ -107,6 +107,8 @@ Partial Public Class Procedura_guidata
                 btnIndietro2.Enabled = True
 
                 nuovaTab()
+                ' The tick ends here: nothing is polled once the unit is gone.
+                Return
             End If
 
             If (mCom.Serial_isOpen()) Then

@@ -384,6 +384,8 @@ Partial Public Class Procedura_guidata
                     Timer5.Start()
                     ' Each port that does not answer replaces serialCommProc, which is then bound
                     ' to the last such port. bl_reset and the background worker use that instance.
+                    ' The port of the instance replaced is closed first.
+                    If serialCommProc IsNot Nothing Then serialCommProc.portClose()
                     serialCommProc = New SerialCommandProcessor(mHexImage)
                     serialCommProc.PortName = coms(i)
                     serialCommProc.PortOpen()
@@ -405,8 +407,8 @@ Partial Public Class Procedura_guidata
 
     Private Sub btnBootLoader_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBootLoader.Click
         Try
-            ' SerialBootloader.exe must sit in the program's startup folder. Any failure to start
-            ' it is silently ignored.
+            ' SerialBootloader.exe must sit in the program's startup folder. A failure to start
+            ' it is shown with the system's message.
             Dim myFileName As String = Application.StartupPath + "\SerialBootloader.exe"
             Dim myArguments As String = ""
 
@@ -424,7 +426,7 @@ Partial Public Class Procedura_guidata
                 System.Threading.Thread.Sleep(400)
             End While
         Catch ex As Exception
-
+            visualizzaMsg(ex.Message)
         End Try
     End Sub
 

@@ -182,6 +182,17 @@ Class Unita
         Next
     End Sub
 
+    'legge (valori Nothing) o scrive i registri della centralina dalla porta, come il programma
+    Public Function Registri(ByVal inizio As Integer, ByVal quanti As Integer, Optional ByVal valori As Integer() = Nothing) As Integer()
+        Dim com As New SerialModbusRTU.Modbus.clsSeriale
+        com.Serial_Open(Porta, 38400, IO.Ports.Parity.None, 8, IO.Ports.StopBits.One, 300, IO.Ports.Handshake.None)
+        Dim rtu As New SerialModbusRTU.Modbus.clsModbus With {.Address = 1}
+        rtu.Modbus_setSerial(com)
+        If valori IsNot Nothing Then rtu.Write_Multiple_Register(inizio, quanti, valori)
+        Registri = rtu.Read_Holding_Registers(inizio, quanti)
+        com.Serial_Close()
+    End Function
+
     'ferma solo la centralina: la porta resta, ma nessuno risponde
     Public Sub FermaCentralina()
         If centralina Is Nothing OrElse centralina.HasExited Then Return

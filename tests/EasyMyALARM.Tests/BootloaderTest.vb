@@ -34,10 +34,18 @@ Public Class BootloaderTest
 
     ' La ricerca lega il reset all'ultima porta che non risponde come centralina; Esci lo invia
     ' li' e chiude il programma.
+    ' Le porte che non rispondono prima dell'ultima (qui /dev/ttyS0, che c'e' su queste macchine)
+    ' non restano aperte.
     <Fact>
     Sub EsciInviaIlResetAllaPortaCheNonRisponde()
+        Dim aperteS0 As Func(Of Integer) = Function()
+                                               Dim ls As Process = Process.Start(New ProcessStartInfo("ls", "-l /proc/" & Process.GetCurrentProcess().Id & "/fd") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                                               Return ls.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.None).Count(Function(l) l.EndsWith("-> /dev/ttyS0"))
+                                           End Function
+        Dim prima As Integer = aperteS0()
         Using u As New Unita(porta:="/dev/ttyACM0", conCentralina:=False), r As New Risponditore, f As Procedura_guidata = ProceduraConnessa()
             Assert.Equal(1, PaginaMostrata(f))
+            Assert.True(aperteS0() <= prima)
             Using estremo As New IO.FileStream(Unita.ESTREMO, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite, 1)
                 ' Dopo le richieste Modbus della ricerca: un reset da Esci, uno dalla chiusura confermata.
                 Dim resets As Byte() = {&HF, &H8, &H4, &HF, &H8, &H4}

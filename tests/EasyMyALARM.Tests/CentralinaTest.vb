@@ -40,14 +40,20 @@ Public Class CentralinaTest
     <Fact>
     Sub CaricaModificaInviaERileggeLaConfigurazione()
         Using u As New Unita, r As New Risponditore
+            ' Pesatura attiva, 2 decimali, peso dell'impulso 0,25.
+            u.Registri(208, 3, {&H8200, 0, 25})
             Using f As Procedura_guidata = ProceduraConnessa()
                 f.btnModCfg.PerformClick()
                 f.btnLoadStrum.PerformClick()
                 Assert.True(PaginaMostrata(f) = 7, String.Join(" | ", r.Messaggi))
+                Assert.Equal(1, f.comboPesatura1.SelectedIndex)
+                Assert.Equal(2, f.numUpDownDecimal1.Value)
+                Assert.Equal(0.25D, f.NumericUpDownPesoImpulsoCount1.Value)
 
                 f.TextBoxNUMIN1.Text = "+393331234567"
                 f.btnSendStrum.PerformClick()
                 Assert.Equal(Testi.SendOk, r.Messaggi.Last())
+                Assert.Equal({&H8200, 0, 25}, u.Registri(208, 3))
 
                 f.TextBoxNUMIN1.Text = ""
                 f.btnIndietro2.PerformClick()
@@ -86,8 +92,14 @@ Public Class CentralinaTest
                 f.btnSetPcTime.PerformClick()
                 Assert.True(Attendi(Function() f.txtDataTest.Text = Now.ToString("dd/MM/yyyy")))
 
-                ' La centralina non risponde piu': messaggio e pagina 1.
-                u.Dispose()
+                ' La centralina non risponde piu': ogni pulsante che legge segnala l'errore e la
+                ' lettura periodica riprende, che porta con un messaggio alla pagina 1.
+                u.FermaCentralina()
+                For Each pulsante As Button In {f.ButtonResetCount1, f.Button16}
+                    r.Messaggi.Clear()
+                    pulsante.PerformClick()
+                    Assert.Equal({Testi.ReadErr}, r.Messaggi)
+                Next
                 Assert.True(Attendi(Function() PaginaMostrata(f) = 1, 20))
                 Assert.Contains(Testi.CambioParModbus, r.Messaggi)
             End Using
@@ -98,9 +110,16 @@ Public Class CentralinaTest
     Sub InviaDallUltimaPagina()
         Using u As New Unita, r As New Risponditore, f As Procedura_guidata = ProceduraConnessa()
             f.btnNuovaCfg.PerformClick()
+            ' SIM dati con la conferma via SMS; incremento del tempo con l'opzione 0 (registro 179).
+            f.ComboBoxTipoSIM.SelectedIndex = 0
+            f.ComboBoxRingAckDati.SelectedIndex = 0
+            f.ComboBoxSmsAckDati.SelectedIndex = 1
+            f.ComboBoxTempoIncrementoIN1.SelectedIndex = 0
             AvantiFinoA(f, 35)
             f.Btn_InviaCfg.PerformClick()
             Assert.Equal(Testi.SendOk, r.Messaggi.Last())
+            Assert.Equal(32 + 512, u.Registri(130, 1)(0) And &H330)
+            Assert.Equal({1, 0}, u.Registri(179, 2))
         End Using
     End Sub
 

@@ -25,6 +25,10 @@ Public Class ConfigurazioneTest
             Dim file As String = NuovoFile(".balarm")
             Salva(f, r, file)
             Assert.Equal(IO.File.ReadAllLines(Procedura_guidata.default_ini_avanzata), IO.File.ReadAllLines(file))
+
+            ' La nazione della SIM da' il prefisso internazionale.
+            f.ComboBoxNazioneSim.SelectedItem = "Taiwan"
+            Assert.Equal("+886", f.TextBoxCodiceInternazionale.Text)
         End Using
     End Sub
 
@@ -100,6 +104,14 @@ Public Class ConfigurazioneTest
             f.btnLoadFile.PerformClick()
             Assert.Equal(6, PaginaMostrata(f))
             Assert.Equal(Testi.ErrLoadFile, r.Messaggi.First())
+
+            ' File senza alcune chiavi (di una versione precedente): si carica, le altre restano.
+            r.Messaggi.Clear()
+            IO.File.WriteAllLines(file, {"[MAIN]", "DelayIN2=7"})
+            f.btnLoadFile.PerformClick()
+            Assert.Equal(7, PaginaMostrata(f))
+            Assert.Empty(r.Messaggi)
+            Assert.Equal(7, f.NumericUpDownDelayIN1R.Value)
         End Using
     End Sub
 
