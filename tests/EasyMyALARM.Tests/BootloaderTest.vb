@@ -32,10 +32,9 @@ Public Class BootloaderTest
         End Using
     End Sub
 
-    ' La ricerca lega il reset all'ultima porta che non risponde come centralina; Esci lo invia
-    ' li' e chiude il programma.
-    ' Le porte che non rispondono prima dell'ultima (qui /dev/ttyS0, che c'e' su queste macchine)
-    ' non restano aperte.
+    ' La ricerca lega il reset all'ultima porta che non risponde come centralina, senza lasciare
+    ' aperte quelle prima (qui /dev/ttyS0, che c'e' su queste macchine); Esci lo invia li' e
+    ' chiude il programma.
     <Fact>
     Sub EsciInviaIlResetAllaPortaCheNonRisponde()
         Dim aperteS0 As Func(Of Integer) = Function()
