@@ -8,8 +8,7 @@ Partial Public Class Procedura_guidata
     ''' </summary>
     Private Function encodeCmb(ByRef c As ComboBox) As String
         Try
-            Dim l As String = ""
-            l = CStr(c.Items.Item(c.SelectedIndex))
+            Dim l As String = CStr(c.Items.Item(c.SelectedIndex))
             l = l & "," & String.Format("{0}", c.SelectedIndex)
             Return l
         Catch ex As Exception
@@ -22,8 +21,7 @@ Partial Public Class Procedura_guidata
     ''' </summary>
     Private Sub decodeCmb(ByRef c As ComboBox, s As String)
         Try
-            Dim a As String
-            a = s.Substring(s.LastIndexOf(",") + 1)
+            Dim a As String = s.Substring(s.LastIndexOf(",") + 1)
             c.SelectedIndex = CInt(a)
         Catch ex As Exception
 

@@ -1,11 +1,9 @@
 Imports System.Threading
 Imports System.IO.Ports
-Imports Controlli.TaskMgr
 Imports System.Runtime.InteropServices
 Imports System.Security.Cryptography
 Imports System.Text
 Imports System.Drawing.Printing
-Imports SerialBootloader.SerBootLoader
 
 Partial Public Class Procedura_guidata
     Inherits System.Windows.Forms.Form
@@ -41,7 +39,6 @@ Partial Public Class Procedura_guidata
 
         Dim cod(nr_reg_ToWrite * 2) As Char
         Dim i As Integer
-        Dim nr_byte_ToWrite As Integer
 
         ReDim registri_ok(nr_reg_ToWrite)
 
@@ -82,7 +79,6 @@ Partial Public Class Procedura_guidata
 
 
     Private Function ConvertiRegistriInStringa(nr_reg_ToRead As Short, ByRef registri_letti As Integer()) As String
-        Dim stringa_letta As String = ""
         Dim i As Integer
         Dim nr_char_ToRead As Integer
 
@@ -106,9 +102,7 @@ Partial Public Class Procedura_guidata
         ' Trims the padding beyond the stored byte count, so 577 and 16896 give "AB".
         ReDim Preserve bytes(nr_char_ToRead - 1)
 
-        stringa_letta = System.Text.Encoding.UTF8.GetString(bytes)
-
-        Return stringa_letta
+        Return System.Text.Encoding.UTF8.GetString(bytes)
     End Function
 
 End Class

@@ -1,6 +1,5 @@
 Imports EasyMyALARM.Globali
 Imports SerialModbusRTU.Modbus
-Imports EasyMyALARM.Comandi
 
 Partial Public Class Procedura_guidata
     Inherits System.Windows.Forms.Form

@@ -16,9 +16,7 @@ Partial Public Class Procedura_guidata
         tmp(3) = reply(ind) \ 256
         tmp(2) = reply(ind) Mod 256
 
-        Dim retval As Single = BitConverter.ToSingle(tmp, 0)
-
-        Return retval
+        Return BitConverter.ToSingle(tmp, 0)
     End Function
 
     Private Sub setFloat(ByRef reply() As Integer, ByVal ind As Integer, ByVal s As Single)
@@ -80,8 +78,7 @@ Partial Public Class Procedura_guidata
 
         ' The &H10000L literal makes the multiplication use Long, so it cannot overflow Integer.
         ' Example: 1 and 2 give 65538.
-        Dim valore As ULong = CULng(reply(ind) * &H10000L + reply(ind + 1))
-        Return valore
+        Return CULng(reply(ind) * &H10000L + reply(ind + 1))
 
     End Function
 

@@ -52,7 +52,7 @@ Partial Public Class Procedura_guidata
         pBar3.Value = 0
         pBar3.Visible = True
 
-        Dim rslt As Boolean = sendModbus(pBar3, True)
+        sendModbus(pBar3, True)
 
         btnChangeCfg.Enabled = True
         btnSendStrum.Enabled = True
@@ -128,13 +128,11 @@ Partial Public Class Procedura_guidata
 
 
             Dim ret(8) As Integer
-            Dim retg1() As Integer
 
 
             Dim Moltiplicatore() As Integer
             Dim dbTot As Double
             Dim [Decimal] As Integer
-            ReDim retg1(2)
 
             pBarReading.Value = 10
 
@@ -204,7 +202,7 @@ Partial Public Class Procedura_guidata
             ret = mRtu.Read_Holding_Registers(&HCC, 1)
             ' A value outside the bar's Minimum..Maximum throws. The LEDs and the clock are then
             ' not updated on this tick.
-            ProgressBarSignal.Value = CInt(ret(0).ToString)
+            ProgressBarSignal.Value = ret(0)
 
             ' ##########################################
             ' 1 register, Starting at 193

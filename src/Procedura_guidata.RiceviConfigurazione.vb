@@ -21,8 +21,7 @@ Partial Public Class Procedura_guidata
             mRtu.Address = 1
             mRtu.Timeout = 1000
 
-            Dim rxData() As Int32 = {}
-            ReDim rxData(9)
+            Dim rxData() As Int32
             rxData = mRtu.Read_Holding_Registers(&HD0, 3)
             read_pesi_impulsi(rxData)
             rxData = mRtu.Read_Holding_Registers(&H3, 9)
@@ -904,7 +903,6 @@ Partial Public Class Procedura_guidata
             pBar2.Value = 20
 
             'velocizzzazione
-            ReDim rxData(15)
             rxData = mRtu.Read_Holding_Registers(&H95, 16)
             If rxData.Length = 0 Then
                 rcvModbusError(Nothing)

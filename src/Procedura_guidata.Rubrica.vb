@@ -66,7 +66,6 @@ Partial Public Class Procedura_guidata
                         ' Using closes the file also when a line fails.
                         Using rubricaFile As StreamReader = My.Computer.FileSystem.OpenTextFileReader(filePath)
                             Dim riga As String
-                            Dim i = 0
                             Do
                                 riga = rubricaFile.ReadLine()
                                 If Not riga Is Nothing Then
@@ -199,7 +198,7 @@ Partial Public Class Procedura_guidata
             ' Nine elements (0 to 8), matching the 9 registers read from 215. The array is
             ' replaced by each read result.
             Dim Registri As Integer() = New Integer(8) {}
-            Dim Registri_In_formato_ita As Integer() = New Integer(1) {}
+            Dim Registri_In_formato_ita As Integer()
 
             ProgressBar2.Value = 0 'azzero la barra
 
@@ -231,9 +230,6 @@ Partial Public Class Procedura_guidata
                 ' stato_rubrica(0) at 0 forces at least one read.
                 While ((stato_rubrica(0) And &H8000) <> &H8000)  'ciclo di attesa del completamento dell'operazione
                     stato_rubrica = mRtu.Read_Holding_Registers(213, 1)
-                    If (stato_rubrica(0) And &HFFFFFFFF) <> 0 Then
-                        Exit While
-                    End If
                     If (stato_rubrica(0) And &HFFFFFFFF) <> 0 Then
                         Exit While
                     End If
@@ -346,9 +342,6 @@ Partial Public Class Procedura_guidata
                     While ((stato_rubrica(0) And &H8000) <> &H8000)   'ciclo di attesa del completamento dell'operazione
                         stato_rubrica = mRtu.Read_Holding_Registers(213, 1)
                         If ((stato_rubrica(0) And &HFFFFFFFF) <> 0) Then     'se c'e' un errore esco
-                            Exit While
-                        End If
-                        If ((stato_rubrica(0) And &HFFFFFFFF) <> 0) Then
                             Exit While
                         End If
                         System.Threading.Thread.Sleep(100)

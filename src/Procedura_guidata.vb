@@ -158,19 +158,14 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Function Right_Shift(ByVal valore As UInt32, ByVal nr_bit As Integer) As UInt32
-        Dim shift_valore As UInt32
         ' Integer division by 2^nr_bit. Example: &H1234 with 4 bits gives &H123.
-        shift_valore = CType(valore \ CLng(2 ^ nr_bit), UInt32)
-        Return shift_valore
+        Return CType(valore \ CLng(2 ^ nr_bit), UInt32)
     End Function
 
     Private Function Left_Shift(ByVal valore As UInt32, ByVal nr_bit As Integer) As UInt32
-        Dim shift_valore As UInt32
         ' Multiplies as Double, so bits pushed past bit 31 are not dropped: a result above
         ' UInt32.MaxValue raises OverflowException. Example: 3 with 4 bits gives 48.
-        shift_valore = valore * 2 ^ nr_bit
-
-        Return shift_valore
+        Return valore * 2 ^ nr_bit
     End Function
 
     Private Sub Procedura_guidata_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
@@ -291,7 +286,7 @@ Partial Public Class Procedura_guidata
 
     Private Sub showStatoConnesso()
         txtStato.Text = My.Resources.StConnesso()
-        txtStato.Text &= CStr(firmwareBuild)
+        txtStato.Text &= firmwareBuild
     End Sub
 
     Private Sub showStatoDisconnesso()
@@ -316,7 +311,6 @@ Partial Public Class Procedura_guidata
 
     Private Function ricercaOffline() As Boolean
         Dim coms As String()
-        coms = New String() {}
         coms = mCom.Get_Serial()
 
         ' The sort is by string, so descending order gives e.g. COM2, COM10, COM1.
@@ -348,7 +342,6 @@ Partial Public Class Procedura_guidata
         pBarRicercaAut.Value = 0
 
         Dim coms As String()
-        coms = New String() {}
         coms = mCom.Get_Serial()
 
 
@@ -412,13 +405,9 @@ Partial Public Class Procedura_guidata
             Dim myFileName As String = Application.StartupPath + "\SerialBootloader.exe"
             Dim myArguments As String = ""
 
-            Dim startInfo As New ProcessStartInfo
+            Dim startInfo As New ProcessStartInfo(myFileName, myArguments)
 
-            Dim myProcess As New Process
-
-            startInfo = New ProcessStartInfo(myFileName, myArguments)
-
-            myProcess = Process.Start(startInfo)
+            Dim myProcess As Process = Process.Start(startInfo)
             ' Blocks the UI thread, polling every 400 ms, until the bootloader exits, so this form
             ' cannot repaint meanwhile.
             While True
@@ -471,7 +460,6 @@ Partial Public Class Procedura_guidata
     ''' </summary>
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Dim OpenResult As HexImage.FileOpenResult
-        Dim bgw = CType(sender, System.ComponentModel.BackgroundWorker)
 
         OpenResult = mHexImage.OpenHexFile(Me.openFileDialog1)
         barvalue = mHexImage.getProgress
@@ -510,7 +498,6 @@ Partial Public Class Procedura_guidata
             Dim reply() As Integer
 
 
-            reply = New Integer() {}
             reply = mRtu.Read_Holding_Registers(0, 3)
 
             If reply.Length = 3 Then
@@ -556,7 +543,6 @@ Partial Public Class Procedura_guidata
             Dim reply() As Integer
 
 
-            reply = New Integer() {}
             reply = mRtu.Read_Holding_Registers(0, 2)
 
             If reply.Length = 2 Then
@@ -607,7 +593,6 @@ Partial Public Class Procedura_guidata
             Dim reply() As Integer
 
 
-            reply = New Integer() {}
             reply = mRtu.Read_Holding_Registers(0, 1)
 
             ' Any one-register reply counts as success, and the port is then left open for the
