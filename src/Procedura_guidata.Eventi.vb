@@ -360,7 +360,7 @@ Partial Public Class Procedura_guidata
         Call nuovaTab()
     End Sub
 
-    Private Sub ComboBox6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxNazioneSim.SelectedIndexChanged
+    Private Sub ComboBoxNazioneSim_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxNazioneSim.SelectedIndexChanged
         Try
             ' A property passed ByRef is copied back, so a missing key leaves the text box empty.
             ' VB treats "" = Nothing as True, so the next check then puts "+" in it.
@@ -829,10 +829,10 @@ Partial Public Class Procedura_guidata
                 aggiorna_elenco_numeri()
 
                 Dim sw As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(file, True)
-                For i As Integer = 0 To emptySimNoIndex.Length - 1
-                    ' Only positions flagged 1 in emptySimNoIndex are written, one number per
+                For i As Integer = 0 To posizioniOccupate.Length - 1
+                    ' Only positions flagged 1 in posizioniOccupate are written, one number per
                     ' line, in SIM order.
-                    If emptySimNoIndex(i) = 1 Then
+                    If posizioniOccupate(i) = 1 Then
                         sw.WriteLine(simNumeri(i))
                     End If
                 Next

@@ -749,13 +749,13 @@ Partial Public Class Procedura_guidata
             ' The year field holds an offset from 2000. An impossible date such as 31 February
             ' throws here and is reported through the Catch. By then every register above has
             ' already been written to the device.
-            Dim datagattore As New DateTime(Convert.ToInt32(NumUpDownYear.Value + 2000), Convert.ToInt32(NumUpDownMonth.Value), Convert.ToInt32(NumUpDownDay.Value), Convert.ToInt32(NumUpDownHour.Value), Convert.ToInt32(NumUpDownMinute.Value), Convert.ToInt32(NumUpDownSecond.Value))
+            Dim dataOra As New DateTime(Convert.ToInt32(NumUpDownYear.Value + 2000), Convert.ToInt32(NumUpDownMonth.Value), Convert.ToInt32(NumUpDownDay.Value), Convert.ToInt32(NumUpDownHour.Value), Convert.ToInt32(NumUpDownMinute.Value), Convert.ToInt32(NumUpDownSecond.Value))
 
             Dim data0 As New DateTime(2000, 1, 1, 0, 0, 0)
             Dim DiffInSeconds As Long
             ' The clock is sent as seconds since 2000-01-01 00:00:00. For example, 2000-01-02
             ' 00:00:00 gives 86400, sent as high word 1 and low word 20864.
-            DiffInSeconds = DateDiff(DateInterval.Second, data0, datagattore)
+            DiffInSeconds = DateDiff(DateInterval.Second, data0, dataOra)
 
             Datain(0) = (DiffInSeconds And &HFFFF0000) / 65536
             Datain(1) = DiffInSeconds And &HFFFF

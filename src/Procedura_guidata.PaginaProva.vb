@@ -132,7 +132,7 @@ Partial Public Class Procedura_guidata
 
             Dim Moltiplicatore() As Integer
             Dim dbTot As Double
-            Dim [Decimal] As Integer
+            Dim decimali As Integer
 
             pBarReading.Value = 10
 
@@ -156,7 +156,7 @@ Partial Public Class Procedura_guidata
 
             ret = mRtu.Read_Holding_Registers(&HD0, 2)
             ' Bits 8 and 9 give the number of decimals, 0 to 3. For example, 0x0200 gives 2.
-            [Decimal] = (ret(0) And &H300) / 256
+            decimali = (ret(0) And &H300) / 256
 
 
             pBarReading.Value = 50
@@ -184,12 +184,12 @@ Partial Public Class Procedura_guidata
             dbTot = CLng(actValue(0)) * 65536 + CLng(actValue(1))
             ' The value is scaled by the multiplier and the decimals. For example, 131077 * 1 /
             ' 10^2 = 1310.77.
-            TextBoxCount1.Text = (dbTot * Moltiplicatore(0) / 10 ^ [Decimal]).ToString
+            TextBoxCount1.Text = (dbTot * Moltiplicatore(0) / 10 ^ decimali).ToString
 
             pBarReading.Value = 80
 
             dbTot = CLng(actValue(2)) * 65536 + CLng(actValue(3))
-            TextBoxTot1.Text = (dbTot * Moltiplicatore(0) / 10 ^ [Decimal]).ToString
+            TextBoxTot1.Text = (dbTot * Moltiplicatore(0) / 10 ^ decimali).ToString
 
             pBarReading.Value = 80
 
@@ -275,8 +275,8 @@ Partial Public Class Procedura_guidata
             ' example, 1 and 0 give 65536 s, which is 2000-01-01 18:12:16. A high word of 32768 or
             ' more exceeds Int32, and CInt throws.
             Dim sec As Integer = CInt((ret(0) * 65536.0) + (ret(1)))
-            Dim dconv As New DateTime(2000, 1, 1, 0, 0, 0)
-            Dim data As DateTime = DateAdd(DateInterval.Second, sec, dconv)
+            Dim data0 As New DateTime(2000, 1, 1, 0, 0, 0)
+            Dim data As DateTime = DateAdd(DateInterval.Second, sec, data0)
 
             txtDataTest.Text = String.Format("{0:d2}/{1:d2}/{2:d4}", data.Day, data.Month, data.Year)
             txtOraTest.Text = String.Format("{0:d2}:{1:d2}:{2:d2}", data.Hour, data.Minute, data.Second)

@@ -13,10 +13,10 @@ Partial Public Class Procedura_guidata
     ''' Slot j stands for phone-book position j + 1. The clear loops write slots 0 to 249, so this
     ''' array and simNumeri need at least 250 elements.
     ''' </summary>
-    Private emptySimNoIndex(249) As Integer   'Vettore che contiene 1 dove la sim e' memorizzata, 0 dove non e' occupata (per riempire indice)
+    Private posizioniOccupate(249) As Integer   'Vettore che contiene 1 dove la sim e' memorizzata, 0 dove non e' occupata (per riempire indice)
     ''' <summary>
-    ''' Kept in step with emptySimNoIndex: the text at j is shown only while emptySimNoIndex(j) is
-    ''' 1.
+    ''' Kept in step with posizioniOccupate: the text at j is shown only while
+    ''' posizioniOccupate(j) is 1.
     ''' </summary>
     Private simNumeri(249) As String
 
@@ -57,7 +57,7 @@ Partial Public Class Procedura_guidata
                     Else
                         txtContenutoRubrica.Text = ""
                         For j As Integer = 0 To 249   'cancello vettori di supporto
-                            emptySimNoIndex(j) = 0
+                            posizioniOccupate(j) = 0
                             simNumeri(j) = ""
                         Next
 
@@ -114,7 +114,7 @@ Partial Public Class Procedura_guidata
 
             txtContenutoRubrica.Text = ""
             For j As Integer = 0 To 249   'cancello vettori di supporto
-                emptySimNoIndex(j) = 0
+                posizioniOccupate(j) = 0
                 simNumeri(j) = ""
             Next
 
@@ -154,7 +154,7 @@ Partial Public Class Procedura_guidata
                     ' The NumericUpDown holds the 1-based position shown in the list, so slot
                     ' position - 1 is cleared. Its value must lie between 1 and the array length.
                     ' The local slots change only after all three writes got a reply.
-                    emptySimNoIndex(numUpDownIndiceRubricaCancellare.Value - 1) = 0
+                    posizioniOccupate(numUpDownIndiceRubricaCancellare.Value - 1) = 0
                     simNumeri(numUpDownIndiceRubricaCancellare.Value - 1) = ""
                     aggiorna_elenco_numeri()
 
@@ -198,19 +198,19 @@ Partial Public Class Procedura_guidata
             ' Nine elements (0 to 8), matching the 9 registers read from 215. The array is
             ' replaced by each read result.
             Dim Registri As Integer() = New Integer(8) {}
-            Dim Registri_In_formato_ita As Integer()
+            Dim Registri_conteggio As Integer()
 
             ProgressBar2.Value = 0 'azzero la barra
 
-            Registri_In_formato_ita = mRtu.Read_Holding_Registers(214, 1)
+            Registri_conteggio = mRtu.Read_Holding_Registers(214, 1)
             ' The count sits in the high byte of register 214, so the low byte is masked off and
             ' the rest shifted down. For example, &H0A00 gives 2560 / 256 = 10 stored positions.
             ' The masked value is always a multiple of 256, so the division is exact. A count of 0
             ' skips the loop and leaves both arrays untouched.
-            Registri_In_formato_ita(0) = (Registri_In_formato_ita(0) And &HFF00) / 256 'la length occupa un byte
+            Registri_conteggio(0) = (Registri_conteggio(0) And &HFF00) / 256 'la length occupa un byte
             'ho il numero di sim memorizzate in rubrica posso iniziare la lettura ora
 
-            For i As Integer = 1 To Registri_In_formato_ita(0) Step 1
+            For i As Integer = 1 To Registri_conteggio(0) Step 1
                 Registri_risposta = mRtu.Write_Single_Register(213, i) 'invio il primo indice
                 If Registri_risposta.Length = 0 Then
                     erroreRubrica()
@@ -241,10 +241,10 @@ Partial Public Class Procedura_guidata
                 ' A first register of 0 means the position holds no number, so the slot is cleared
                 ' rather than left with an older number.
                 If (Registri(0) = 0) Then
-                    emptySimNoIndex(i - 1) = 0
+                    posizioniOccupate(i - 1) = 0
                     simNumeri(i - 1) = ""
                 Else
-                    emptySimNoIndex(i - 1) = 1
+                    posizioniOccupate(i - 1) = 1
                     simNumeri(i - 1) = ConvertiRegistriInStringa(9, Registri)
                 End If
                 ' Progress assumes 250 positions: i = 25 gives 25 / 250 * 100 = 10. The result is
@@ -301,8 +301,8 @@ Partial Public Class Procedura_guidata
         Dim indiceDaScrivere As Integer = 0
         ' indiceDaScrivere stays 0 when every slot is marked 1. The local update after a
         ' successful write needs it to be at least 1.
-        For j As Integer = 0 To emptySimNoIndex.Length - 1 'cerco spazio libero in rubrica    
-            If emptySimNoIndex(j) <> 1 Then
+        For j As Integer = 0 To posizioniOccupate.Length - 1 'cerco spazio libero in rubrica    
+            If posizioniOccupate(j) <> 1 Then
                 indiceDaScrivere = j + 1
                 Exit For
             End If
@@ -380,7 +380,7 @@ Partial Public Class Procedura_guidata
                     ProgressBar2.Value = 100 'aggiorno progress bar
 
                     'ok rubrica scritta corretteamente aggiungo la sim alla rubrica
-                    emptySimNoIndex(indiceDaScrivere - 1) = 1
+                    posizioniOccupate(indiceDaScrivere - 1) = 1
                     simNumeri(indiceDaScrivere - 1) = numero
 
                     aggiorna_elenco_numeri() 'aggiorno elenco
@@ -400,8 +400,8 @@ Partial Public Class Procedura_guidata
     ''' </summary>
     Private Sub aggiorna_elenco_numeri() 'aggiorno testo sotto a rubrica
         txtContenutoRubrica.Text = ""
-        For j As Integer = 0 To emptySimNoIndex.Length - 1
-            If emptySimNoIndex(j) = 1 Then
+        For j As Integer = 0 To posizioniOccupate.Length - 1
+            If posizioniOccupate(j) = 1 Then
                 txtContenutoRubrica.Text = txtContenutoRubrica.Text + (j + 1).ToString + "        " + simNumeri(j) + vbCrLf
             End If
         Next

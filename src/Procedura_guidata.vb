@@ -74,9 +74,7 @@ Partial Public Class Procedura_guidata
 
     Private Sub Procedura_guidata_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim i As Integer
-        ' This local Version shadows the firmwareVers field, so the label shows the program's
-        ' assembly version, not the device firmware.
-        Dim firmwareVers As Version
+        Dim versione As Version
 
         ' All pages are taken out of the tab control into tabs() in design order, because page 0
         ' is removed each pass. stato then indexes this array, and only one page is ever shown.
@@ -98,9 +96,9 @@ Partial Public Class Procedura_guidata
         cmbModbusBaud.SelectedIndex = 0
 
         txtStato.Text = My.Resources.StNonConnesso()
-        firmwareVers = Reflection.Assembly.GetExecutingAssembly().GetName().Version
+        versione = Reflection.Assembly.GetExecutingAssembly().GetName().Version
         ' Minor and build are joined with no separator. Example: 1.2.3 shows as "VER 1.23".
-        Label_version.Text = String.Format("VER {0}.{1}{2}", firmwareVers.Major, firmwareVers.Minor, firmwareVers.Build)
+        Label_version.Text = String.Format("VER {0}.{1}{2}", versione.Major, versione.Minor, versione.Build)
 
 
         ' '' ''setta working directories
