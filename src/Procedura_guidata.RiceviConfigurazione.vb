@@ -1085,16 +1085,16 @@ Partial Public Class Procedura_guidata
             ' 2000-01-01 18:12:16.
             tempo = rxData(0) * 65536.0 + rxData(1)
             Dim tempoBase As New DateTime(2000, 1, 1, 0, 0, 0)
-            Dim tempoBase2 As DateTime
-            tempoBase2 = DateAdd(DateInterval.Second, tempo, tempoBase)
+            Dim dataOra As DateTime
+            dataOra = DateAdd(DateInterval.Second, tempo, tempoBase)
 
             ' The year control holds the offset from 2000, so 2024 shows as 24.
-            NumUpDownYear.Value = tempoBase2.Year - 2000
-            NumUpDownMonth.Value = tempoBase2.Month
-            NumUpDownDay.Value = tempoBase2.Day
-            NumUpDownHour.Value = tempoBase2.Hour
-            NumUpDownMinute.Value = tempoBase2.Minute
-            NumUpDownSecond.Value = tempoBase2.Second
+            NumUpDownYear.Value = dataOra.Year - 2000
+            NumUpDownMonth.Value = dataOra.Month
+            NumUpDownDay.Value = dataOra.Day
+            NumUpDownHour.Value = dataOra.Hour
+            NumUpDownMinute.Value = dataOra.Minute
+            NumUpDownSecond.Value = dataOra.Second
 
             Dim readGiornoSettimanaleTempo(1) As Int32
             Dim readMensileTempo(10) As Int32
